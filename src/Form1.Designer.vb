@@ -528,13 +528,13 @@ Partial Class Form1
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.DefaultExt = "txt"
-        Me.OpenFileDialog1.Filter = """Text files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.OpenFileDialog1.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         Me.OpenFileDialog1.Title = "Load file"
         '
         'SaveFileDialog1
         '
         Me.SaveFileDialog1.DefaultExt = "txt"
-        Me.SaveFileDialog1.Filter = """Text files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.SaveFileDialog1.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         Me.SaveFileDialog1.Title = "Save Text"
         '
         'Form1

@@ -348,25 +348,25 @@ Public Class Form1
         Select Case TabControl1.SelectedIndex
 
             Case 0
-                TextBox1.Text = " "
+                TextBox1.Text = ""
             Case 1
-                TextBox2.Text = " "
+                TextBox2.Text = ""
             Case 2
-                TextBox3.Text = " "
+                TextBox3.Text = ""
             Case 3
-                TextBox4.Text = " "
+                TextBox4.Text = ""
             Case 4
-                TextBox5.Text = " "
+                TextBox5.Text = ""
             Case 5
-                TextBox6.Text = " "
+                TextBox6.Text = ""
             Case 6
-                TextBox7.Text = " "
+                TextBox7.Text = ""
             Case 7
-                TextBox8.Text = " "
+                TextBox8.Text = ""
             Case 8
-                TextBox9.Text = " "
+                TextBox9.Text = ""
             Case 9
-                TextBox10.Text = " "
+                TextBox10.Text = ""
 
             Case Else
                 MsgBox("An unknown error has occurred", MsgBoxStyle.Exclamation)
@@ -421,7 +421,7 @@ Public Class Form1
         OpenFileDialog1.Multiselect = False
         OpenFileDialog1.DefaultExt = "pdf"
         OpenFileDialog1.Filter = "PDF files (*.pdf)|*.pdf|All files (*.*)|*.*"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         AxAcroPDF1.LoadFile(OpenFileDialog1.FileName)
 
@@ -433,7 +433,7 @@ Public Class Form1
         OpenFileDialog1.Multiselect = False
         OpenFileDialog1.DefaultExt = "vsd"
         OpenFileDialog1.Filter = "VSD files (*.vsd)|*.vsd|All files (*.*)|*.*"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         AxViewer1.Load(OpenFileDialog1.FileName)
 

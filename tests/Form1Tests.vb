@@ -67,11 +67,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ClearLeavesASingleSpace()
+    Public Sub ClearEmptiesTheSelectedPage()
         f.TabControl1.SelectedIndex = 1
         f.TextBox2.Text = "some notes"
         f.ToolStripButton10.PerformClick()
-        Assert.Equal(" ", f.TextBox2.Text)
+        Assert.Equal("", f.TextBox2.Text)
     End Sub
 
     <Fact>

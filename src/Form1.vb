@@ -38,9 +38,9 @@ Public Class Form1
         ' Nothing in this file clears FirstUsage.
         If My.Settings.FirstUsage = True Then
 
-            Dim f2 As New Startup
-            f2.Show()
-            f2.BringToFront()
+            Dim startupScreen As New Startup
+            startupScreen.Show()
+            startupScreen.BringToFront()
 
         End If
 
@@ -48,8 +48,8 @@ Public Class Form1
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
 
-        Dim f2 As New AboutBox1
-        f2.Show()
+        Dim aboutBox As New AboutBox1
+        aboutBox.Show()
 
     End Sub
 
@@ -59,8 +59,8 @@ Public Class Form1
     ''' </summary>
     Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
 
-        Dim f2 As New Form1
-        f2.Show()
+        Dim newWindow As New Form1
+        newWindow.Show()
 
     End Sub
 

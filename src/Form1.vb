@@ -377,32 +377,32 @@ Public Class Form1
     Private Sub ToolStripButton14_Click(sender As Object, e As EventArgs) Handles ToolStripButton14.Click
 
         ' DateString gives the system date in MM-dd-yyyy form, whatever the regional settings are.
-        Dim newtime As String = DateString
+        Dim todaysDate As String = DateString
 
         Select Case TabControl1.SelectedIndex
 
             Case 0
                 ' Setting Text replaces the whole contents, which also replaces the text box's
                 ' single-level undo buffer.
-                TextBox1.Text = newtime & vbNewLine & TextBox1.Text
+                TextBox1.Text = todaysDate & vbNewLine & TextBox1.Text
             Case 1
-                TextBox2.Text = newtime & vbNewLine & TextBox2.Text
+                TextBox2.Text = todaysDate & vbNewLine & TextBox2.Text
             Case 2
-                TextBox3.Text = newtime & vbNewLine & TextBox3.Text
+                TextBox3.Text = todaysDate & vbNewLine & TextBox3.Text
             Case 3
-                TextBox4.Text = newtime & vbNewLine & TextBox4.Text
+                TextBox4.Text = todaysDate & vbNewLine & TextBox4.Text
             Case 4
-                TextBox5.Text = newtime & vbNewLine & TextBox5.Text
+                TextBox5.Text = todaysDate & vbNewLine & TextBox5.Text
             Case 5
-                TextBox6.Text = newtime & vbNewLine & TextBox6.Text
+                TextBox6.Text = todaysDate & vbNewLine & TextBox6.Text
             Case 6
-                TextBox7.Text = newtime & vbNewLine & TextBox7.Text
+                TextBox7.Text = todaysDate & vbNewLine & TextBox7.Text
             Case 7
-                TextBox8.Text = newtime & vbNewLine & TextBox8.Text
+                TextBox8.Text = todaysDate & vbNewLine & TextBox8.Text
             Case 8
-                TextBox9.Text = newtime & vbNewLine & TextBox9.Text
+                TextBox9.Text = todaysDate & vbNewLine & TextBox9.Text
             Case 9
-                TextBox10.Text = newtime & vbNewLine & TextBox10.Text
+                TextBox10.Text = todaysDate & vbNewLine & TextBox10.Text
 
             Case Else
                 MsgBox("An unknown error has occurred", MsgBoxStyle.Exclamation)
